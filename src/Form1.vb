@@ -48,15 +48,15 @@ Friend Class Form1
     End Sub
 
     Private Sub ReadTime_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ReadTime.Tick
-        Dim newData As Integer
+        Dim oldData As Integer
         Dim changes As Integer
         Dim index As Short
 
-        ' newData keeps the previous reading, because DIO_ReadAll overwrites DIOData. The copy
+        ' oldData keeps the previous reading, because DIO_ReadAll overwrites DIOData. The copy
         ' must come first or the XOR below finds no changed lines.
-        newData = DIOData
+        oldData = DIOData
         Call AIOUSB.DIO_ReadAll(DeviceIndex, DIOData)
-        changes = DIOData Xor newData
+        changes = DIOData Xor oldData
 
         ' A pending DoUpdate makes all sixteen pictures redraw once, even when no line changed.
         If DoUpdate Then
