@@ -36,7 +36,7 @@ Friend Class Form1
 
         ' Bit 0 of portstate follows checkbox 0, and bit 1 follows checkbox 1.
         For bit = 0 To 1
-            If OutCheck(bit).CheckState = 1 Then
+            If OutCheck(bit).CheckState = System.Windows.Forms.CheckState.Checked Then
                 portstate = portstate Or (1 << bit)
             End If
         Next bit
