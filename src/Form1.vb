@@ -11,7 +11,7 @@ Friend Class Form1
         Dim Direction As Byte
         DeviceIndex = &HFFFFFFFDUI
 
-        Direction = &H0  '0 for all output
+        Direction = &H0  '0 for all input
         DIOData = -1
         status = AIOUSB.DIO_Configure(DeviceIndex, 0, Direction, DIOData)
         DoUpdate = True
